@@ -4,16 +4,24 @@
 Public Class fSetup
 
     Private Sub btnLibrary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLibrary.Click
-        ' Process.Start with a web address lets the shell open it in the default browser.
-        System.Diagnostics.Process.Start("http://www.vendor.example/vss2008/vss2008Serial.aspx")
+        ' OpenPage hands the web address to Process.Start (to xdg-open on Unix), so the shell opens it in the default browser.
+        OpenPage("http://www.vendor.example/vss2008/vss2008Serial.aspx")
     End Sub
 
     Private Sub btnInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstall.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/vss2008/vss2008Serial.aspx")
+        OpenPage("http://www.vendor.example/vss2008/vss2008Serial.aspx")
     End Sub
 
     Private Sub btnTrain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrain.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/vss2008/vss2008Help.aspx")
+        OpenPage("http://www.vendor.example/vss2008/vss2008Help.aspx")
+    End Sub
+
+    Private Sub OpenPage(ByVal address As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", address)
+        Else
+            System.Diagnostics.Process.Start(address)
+        End If
     End Sub
 
 End Class
