@@ -9,7 +9,7 @@ Public Class fSetup
     End Sub
 
     Private Sub btnInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstall.Click
-        OpenPage("http://www.vendor.example/vss2008/vss2008Serial.aspx")
+        OpenPage("http://www.vendor.example/vss2008/vss2008Download.aspx")
     End Sub
 
     Private Sub btnTrain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrain.Click
