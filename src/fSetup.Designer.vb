@@ -27,7 +27,7 @@ Partial Class fSetup
         Me.btnTrain = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.btnLibrary = New System.Windows.Forms.Button()
+        Me.btnRegister = New System.Windows.Forms.Button()
         Me.btnInstall = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -70,15 +70,15 @@ Partial Class fSetup
         Me.Label1.TabIndex = 15
         Me.Label1.Text = "Click to install Download Visual Slide Studio 2008"
         '
-        'btnLibrary
+        'btnRegister
         '
-        Me.btnLibrary.Location = New System.Drawing.Point(44, 124)
-        Me.btnLibrary.Name = "btnLibrary"
-        Me.btnLibrary.Size = New System.Drawing.Size(99, 23)
-        Me.btnLibrary.TabIndex = 13
-        Me.btnLibrary.Tag = "1"
-        Me.btnLibrary.Text = "Register"
-        Me.btnLibrary.UseVisualStyleBackColor = True
+        Me.btnRegister.Location = New System.Drawing.Point(44, 124)
+        Me.btnRegister.Name = "btnRegister"
+        Me.btnRegister.Size = New System.Drawing.Size(99, 23)
+        Me.btnRegister.TabIndex = 13
+        Me.btnRegister.Tag = "1"
+        Me.btnRegister.Text = "Register"
+        Me.btnRegister.UseVisualStyleBackColor = True
         '
         'btnInstall
         '
@@ -110,7 +110,7 @@ Partial Class fSetup
         Me.Controls.Add(Me.btnTrain)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.btnLibrary)
+        Me.Controls.Add(Me.btnRegister)
         Me.Controls.Add(Me.btnInstall)
         Me.Controls.Add(Me.PictureBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -126,7 +126,7 @@ Partial Class fSetup
     Friend WithEvents btnTrain As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents btnLibrary As System.Windows.Forms.Button
+    Friend WithEvents btnRegister As System.Windows.Forms.Button
     Friend WithEvents btnInstall As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 

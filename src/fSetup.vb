@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class fSetup
 
-    Private Sub btnLibrary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLibrary.Click
+    Private Sub btnRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegister.Click
         ' OpenPage hands the web address to Process.Start (to xdg-open on Unix), so the shell opens it in the default browser.
         OpenPage("http://www.vendor.example/vss2008/vss2008Serial.aspx")
     End Sub

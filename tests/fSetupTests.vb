@@ -17,7 +17,7 @@ Public Class fSetupTests
     End Sub
 
     <Theory>
-    <InlineData("btnLibrary", "http://www.vendor.example/vss2008/vss2008Serial.aspx")>
+    <InlineData("btnRegister", "http://www.vendor.example/vss2008/vss2008Serial.aspx")>
     <InlineData("btnInstall", "http://www.vendor.example/vss2008/vss2008Download.aspx")>
     <InlineData("btnTrain", "http://www.vendor.example/vss2008/vss2008Help.aspx")>
     Public Sub ButtonOpensItsPageInTheBrowser(button As String, address As String)
